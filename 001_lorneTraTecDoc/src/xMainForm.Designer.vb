@@ -58,8 +58,8 @@ Partial Class xMainForm
         '
         'TblArtikliBindingSource
         '
-        Me.TblArtikliBindingSource.DataMember = "tblArtikli"
         Me.TblArtikliBindingSource.DataSource = Me.MileNorBindingSource
+        Me.TblArtikliBindingSource.DataMember = "tblArtikli"
         '
         'MileNorBindingSource
         '
