@@ -65,7 +65,7 @@ Module modMain
             Else
                 ConnString = ConnString & "Integrated Security=SSPI;Persist Security Info=False;Connection TimeOut=" & vTimeOut & ";"
             End If
-        Else : ConnString = "Network Library=DBMSSOCN;Data Source=" & vSrv & "," & vPort & ";Initial Catalog=" & vzBaza & ";User ID=" & vLogin & ";Password=" & vPWD & ";Connection Timeout=" & vTimeOut & ";"
+        Else : ConnString = "Data Source=tcp:" & vSrv & "," & vPort & ";Initial Catalog=" & vzBaza & ";User ID=" & vLogin & ";Password=" & vPWD & ";Connection Timeout=" & vTimeOut & ";"
         End If
         Return ConnString
     End Function

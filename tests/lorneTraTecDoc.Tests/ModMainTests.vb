@@ -28,9 +28,9 @@ Public Class ModMainTests
     <Fact>
     Public Sub GetDB_InternetConnectionGoesOverTcpToThePort()
         SetGlobals("False", True, 14330)
-        Assert.Equal("Network Library=DBMSSOCN;Data Source=srv,14330;Initial Catalog=db;User ID=user;Password=secret;Connection Timeout=60;", modMain.GetDB(sBaza:="db"))
+        Assert.Equal("Data Source=tcp:srv,14330;Initial Catalog=db;User ID=user;Password=secret;Connection Timeout=60;", modMain.GetDB(sBaza:="db"))
         SetGlobals("False", False, 0)
-        Assert.StartsWith("Network Library=DBMSSOCN;Data Source=srv,1433;", modMain.GetDB(bJeLiInternetKonekcija:=True))
+        Assert.StartsWith("Data Source=tcp:srv,1433;", modMain.GetDB(bJeLiInternetKonekcija:=True))
     End Sub
 
     <Fact>
