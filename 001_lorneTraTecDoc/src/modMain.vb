@@ -124,15 +124,10 @@ Module modMain
             Decrstream.Write(DataToDecrypt, 0, DataToDecrypt.Length)
             Decrstream.FlushFinalBlock()
 
-            Dim sBuilder As New System.Text.StringBuilder
             Dim byteArr() As Byte
             byteArr = strm.ToArray
 
-            For index As Integer = 0 To UBound(byteArr)
-                sBuilder.Append(Chr(byteArr(index)))
-            Next
-
-            DecryptString = sBuilder.ToString
+            DecryptString = System.Text.UTF8Encoding.UTF8.GetString(byteArr)
         Catch ex As Exception
             DecryptString = ""
         End Try

@@ -35,9 +35,9 @@ Public Class ModMainTests
 
     <Fact>
     Public Sub EncryptString_RoundTripsThroughDecryptString()
-        Dim cipher As String = modMain.EncryptString("Lozinka 123")
+        Dim cipher As String = modMain.EncryptString("Lozinka čćđšž 123")
         Assert.Matches("^([0-9A-F]{16})+$", cipher)
-        Assert.Equal("Lozinka 123", modMain.DecryptString(cipher))
+        Assert.Equal("Lozinka čćđšž 123", modMain.DecryptString(cipher))
     End Sub
 
     <Fact>
