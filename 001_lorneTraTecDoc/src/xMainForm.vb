@@ -96,19 +96,22 @@ Public Class xMainForm
             Dim SQLConn As SqlConnection = New SqlConnection(GetDB("Ime Servera-Inace je gSrv", gDBName, False, "Korisnicko Ime-Inace je gLogin", "Korisnicka Lozinka-Inace je gPWD", False, 60, 0))
             Dim SQLCmdFindFirma As SqlCommand = New SqlCommand("SELECT F_FIRMAIME FROM dbo.typMojaFirma", SQLConn)
             SQLConn.Open()
-            ' Closing the reader also closes SQLConn.
-            Dim SQLrdr As SqlDataReader = SQLCmdFindFirma.ExecuteReader(CommandBehavior.CloseConnection)
-            SQLCmdFindFirma.Dispose()
-
             Dim xNazivMe As String = String.Empty
+            Try
+                ' Closing the reader also closes SQLConn.
+                Dim SQLrdr As SqlDataReader = SQLCmdFindFirma.ExecuteReader(CommandBehavior.CloseConnection)
+                SQLCmdFindFirma.Dispose()
 
-            ' Only the last row's name is kept; an empty table leaves the name blank.
-            While SQLrdr.Read()
-                xNazivMe = SQLrdr.Item(0)
-            End While
+                ' Only the last row's name is kept; an empty table leaves the name blank.
+                While SQLrdr.Read()
+                    xNazivMe = SQLrdr.Item(0)
+                End While
 
-            SQLrdr.Close()
-            SQLConn.Dispose()
+                SQLrdr.Close()
+            Finally
+                ' Released even when the query or a row read fails.
+                SQLConn.Dispose()
+            End Try
 
             ' gDBName must be at least 7 characters long or Substring throws; a 10-character name
             ' shows only its last 3 characters.
