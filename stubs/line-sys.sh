@@ -5,7 +5,7 @@
 # modMain's SecretKey as the key, written as upper-case hex.
 set -euo pipefail
 here=$(dirname "$0")
-key=$(sed -n 's/.*SecretKey As String = "\(.*\)"/\1/p' "$here/../001_lorneTraTecDoc/src/modMain.vb")
+key=$(sed -n 's/.*SecretKey As String = "\(.*\)"/\1/p' "$here/../src/lorneTraTecDoc/modMain.vb")
 pwd_hex=$(printf '%s' 'TecDoc#1' | openssl enc -des-ede -nosalt -K "$(printf '%s' "$key" | md5sum | cut -d' ' -f1)" | od -An -tx1 | tr -d ' \n' | tr a-f A-F)
 dir="$HOME/.mono/registry/CurrentUser/software/e-line/line.sys"
 mkdir -p "$dir"
