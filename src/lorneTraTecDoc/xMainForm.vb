@@ -93,7 +93,7 @@ Public Class xMainForm
 
         'Da li se može raditi ....
         If gMozeSeRaditi = True Then
-            Dim SQLConn As SqlConnection = New SqlConnection(GetDB("Ime Servera-Inace je gSrv", gDBName, False, "Korisnicko Ime-Inace je gLogin", "Korisnicka Lozinka-Inace je gPWD", False, 60, 0))
+            Dim SQLConn As SqlConnection = New SqlConnection(GetDB(, gDBName))
             Dim SQLCmdFindFirma As SqlCommand = New SqlCommand("SELECT F_FIRMAIME FROM dbo.typMojaFirma", SQLConn)
             SQLConn.Open()
             Dim xNazivMe As String = String.Empty
@@ -124,7 +124,7 @@ Public Class xMainForm
 
     Private Sub PopulateGCC()
         'Otvaram konekciju prema bazi podataka
-        Dim DBConnection As New SqlConnection(GetDB("Ime Servera-Inace je gSrv", gDBName))
+        Dim DBConnection As New SqlConnection(GetDB(, gDBName))
 
         'Otvaram komandu u koju pišem upit za bazu
         Dim SQLAdap As SqlDataAdapter = New SqlDataAdapter
